@@ -137,6 +137,9 @@ start:
         اطلاعات.TextBox4.Text = My.Computer.FileSystem.ReadAllText("C:\Daftar\Namha\" & ListView1.FocusedItem.Text & "\Mobile.txt")
         اطلاعات.TextBox5.Text = My.Computer.FileSystem.ReadAllText("C:\Daftar\Namha\" & ListView1.FocusedItem.Text & "\Work.txt")
         اطلاعات.TextBox6.Text = My.Computer.FileSystem.ReadAllText("C:\Daftar\Namha\" & ListView1.FocusedItem.Text & "\E-mail.txt")
+        ' The previous photo is released, so that its file isn't kept open.
+        If اطلاعات.PictureBox3.Image IsNot Nothing Then اطلاعات.PictureBox3.Image.Dispose()
+        اطلاعات.PictureBox3.Image = Nothing
         اطلاعات.PictureBox3.Image = Image.FromFile("C:\Daftar\Pictures\" & ListView1.FocusedItem.Text & ".Jpg")
     End Sub
     Private Sub لیست_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
@@ -146,8 +149,8 @@ start:
             ListView1.Items.Add(folder)
         Next
         gn()
-        ' Help is shown unless Help.txt exists and the form is visible.
-        If My.Computer.FileSystem.FileExists("C:\Daftar\Help\Help.txt") = True And Me.Visible = True Then Exit Sub
+        ' Help is shown only when the form is visible and Help.txt doesn't exist.
+        If My.Computer.FileSystem.FileExists("C:\Daftar\Help\Help.txt") = True Or Me.Visible = False Then Exit Sub
         Help.Show()
     End Sub
 End Class

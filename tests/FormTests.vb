@@ -88,5 +88,7 @@ Public Class FormTests
         f.لیست = Nothing
         f.لیست.Show()
         Assert.False(f.Help.Visible)
+        f.لیست.Button3.PerformClick()
+        Assert.False(f.Help.Visible)
     End Sub
 End Class
