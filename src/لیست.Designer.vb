@@ -32,7 +32,7 @@ Partial Class لیست
         Me.ColumnHeader5 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.کپینامToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.کپبتلفنمنزلToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.کپیتلفنمنزلToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.کپیتلفنهمراهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.کپیتلفنمحلکارToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.کپیایمیلToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -95,7 +95,7 @@ Partial Class لیست
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.کپینامToolStripMenuItem, Me.کپبتلفنمنزلToolStripMenuItem, Me.کپیتلفنهمراهToolStripMenuItem, Me.کپیتلفنمحلکارToolStripMenuItem, Me.کپیایمیلToolStripMenuItem, Me.کپیکلسطرToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.کپینامToolStripMenuItem, Me.کپیتلفنمنزلToolStripMenuItem, Me.کپیتلفنهمراهToolStripMenuItem, Me.کپیتلفنمحلکارToolStripMenuItem, Me.کپیایمیلToolStripMenuItem, Me.کپیکلسطرToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(158, 158)
@@ -106,11 +106,11 @@ Partial Class لیست
         Me.کپینامToolStripMenuItem.Size = New System.Drawing.Size(157, 22)
         Me.کپینامToolStripMenuItem.Text = "کپی نام"
         '
-        'کپبتلفنمنزلToolStripMenuItem
+        'کپیتلفنمنزلToolStripMenuItem
         '
-        Me.کپبتلفنمنزلToolStripMenuItem.Name = "کپبتلفنمنزلToolStripMenuItem"
-        Me.کپبتلفنمنزلToolStripMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.کپبتلفنمنزلToolStripMenuItem.Text = "کپی تلفن منزل"
+        Me.کپیتلفنمنزلToolStripMenuItem.Name = "کپیتلفنمنزلToolStripMenuItem"
+        Me.کپیتلفنمنزلToolStripMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.کپیتلفنمنزلToolStripMenuItem.Text = "کپی تلفن منزل"
         '
         'کپیتلفنهمراهToolStripMenuItem
         '
@@ -239,7 +239,7 @@ Partial Class لیست
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents کپینامToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents کپبتلفنمنزلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents کپیتلفنمنزلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents کپیتلفنهمراهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents کپیتلفنمحلکارToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents کپیایمیلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

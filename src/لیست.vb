@@ -88,7 +88,7 @@ start:
         If ListView1.FocusedItem.Text = "" Then Exit Sub
         Clipboard.SetText(ListView1.FocusedItem.Text)
     End Sub
-    Private Sub کپبتلفنمنزلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles کپبتلفنمنزلToolStripMenuItem.Click
+    Private Sub کپیتلفنمنزلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles کپیتلفنمنزلToolStripMenuItem.Click
         'copy home phone
         On Error Resume Next
         If ListView1.FocusedItem.Text = "" Then Exit Sub
