@@ -11,19 +11,17 @@ Public Class لیست
         For r = 0 To ListView1.Items.Count - 1
             names = ListView1.Items(r).Text
             For j = 1 To Len(names)
-                Dim t
                 ' GetDirectories returns full paths, so the first 16 characters
                 ' ("C:\Daftar\Namha\") are dropped, leaving the contact name:
                 ' "C:\Daftar\Namha\Ali" becomes "Ali".
-                t = Mid(names, 17)
-                ListView1.Items(r).Text = t
+                ListView1.Items(r).Text = Mid(names, 17)
             Next
         Next
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Refresh List
         On Error Resume Next
-        For Counter4 = 0 To ListView1.Items.Count - 1
+        For i = 0 To ListView1.Items.Count - 1
             ' The loop bound is fixed when the loop starts, so removing item 0 Count times empties
             ' the list.
             ListView1.Items(0).Remove()
